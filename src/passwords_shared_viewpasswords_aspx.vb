@@ -615,6 +615,44 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
+        Private Sub __BuildControl__control8(ByVal __ctrl As AjaxSettingsCollection)
+            Dim __ctrl1 As AjaxSetting = Me.__BuildControl__control9()
+            __ctrl.Add(__ctrl1)
+            Dim __ctrl2 As AjaxSetting = Me.__BuildControl__control16()
+            __ctrl.Add(__ctrl2)
+            Dim __ctrl3 As AjaxSetting = Me.__BuildControl__control20()
+            __ctrl.Add(__ctrl3)
+            Dim __ctrl4 As AjaxSetting = Me.__BuildControl__control23()
+            __ctrl.Add(__ctrl4)
+            Dim __ctrl5 As AjaxSetting = Me.__BuildControl__control27()
+            __ctrl.Add(__ctrl5)
+            Dim __ctrl6 As AjaxSetting = Me.__BuildControl__control31()
+            __ctrl.Add(__ctrl6)
+            Dim __ctrl7 As AjaxSetting = Me.__BuildControl__control34()
+            __ctrl.Add(__ctrl7)
+            Dim __ctrl8 As AjaxSetting = Me.__BuildControl__control38()
+            __ctrl.Add(__ctrl8)
+            Dim __ctrl9 As AjaxSetting = Me.__BuildControl__control42()
+            __ctrl.Add(__ctrl9)
+            Dim __ctrl10 As AjaxSetting = Me.__BuildControl__control45()
+            __ctrl.Add(__ctrl10)
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlRadAjaxManager1() As RadAjaxManager
+            Dim __ctrl As RadAjaxManager
+            __ctrl = New RadAjaxManager()
+            Me.RadAjaxManager1 = __ctrl
+            CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+            CType(__ctrl, System.Web.UI.Control).ID = "RadAjaxManager1"
+            Me.__BuildControl__control7(__ctrl.ClientEvents)
+            __ctrl.EnableOverlay = False
+            __ctrl.DefaultLoadingPanelID = "RadAjaxLoadingPanel1"
+            Me.__BuildControl__control8(__ctrl.AjaxSettings)
+            Return __ctrl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control50() As AjaxUpdatedControl
             Dim __ctrl As AjaxUpdatedControl
             __ctrl = New AjaxUpdatedControl()

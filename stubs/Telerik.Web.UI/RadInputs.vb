@@ -1,0 +1,178 @@
+' Stands in for Telerik's Telerik.Web.UI library: a small working replacement written from the
+' page's calls. This file holds the text box and the combo box.
+Imports System.Collections.ObjectModel
+Imports System.Collections.Specialized
+Imports System.Web
+Imports System.Web.UI
+Imports System.Web.UI.WebControls
+
+Namespace Telerik.Web.UI
+    ''' <summary>Names of client handlers: accepted and not rendered.</summary>
+    Public Class InputClientEvents
+        Public Property OnValueChanged As String = ""
+        Public Property OnKeyPress As String = ""
+        Public Property OnFocus As String = ""
+        Public Property OnBlur As String = ""
+    End Class
+
+    ''' <summary>A text input that keeps its posted text across postbacks, as a TextBox does.</summary>
+    Public Class RadTextBox
+        Inherits RadWebControl
+        Implements IPostBackDataHandler
+
+        Public Sub New()
+            MyBase.New(HtmlTextWriterTag.Input)
+        End Sub
+
+        Public ReadOnly Property ClientEvents As New InputClientEvents()
+        Public Property AutoPostBack As Boolean
+
+        Public Property Text As String
+            Get
+                Return If(CStr(ViewState("Text")), "")
+            End Get
+            Set(ByVal value As String)
+                ViewState("Text") = value
+            End Set
+        End Property
+
+        Public Event TextChanged As EventHandler
+
+        Protected Overrides Sub OnPreRender(ByVal e As EventArgs)
+            MyBase.OnPreRender(e)
+            If Page IsNot Nothing Then Page.RegisterRequiresPostBack(Me)
+        End Sub
+
+        Protected Overrides Sub AddAttributesToRender(ByVal writer As HtmlTextWriter)
+            writer.AddAttribute(HtmlTextWriterAttribute.Type, "text")
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
+            writer.AddAttribute(HtmlTextWriterAttribute.Value, Text, True)
+            If AutoPostBack AndAlso Page IsNot Nothing Then
+                writer.AddAttribute(HtmlTextWriterAttribute.Onchange, Page.ClientScript.GetPostBackEventReference(Me, ""))
+            End If
+            MyBase.AddAttributesToRender(writer)
+        End Sub
+
+        Public Function LoadPostData(ByVal postDataKey As String, ByVal postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
+            Dim posted As String = postCollection(postDataKey)
+            If posted Is Nothing OrElse posted = Text Then Return False
+            Text = posted
+            Return True
+        End Function
+
+        Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
+            RaiseEvent TextChanged(Me, EventArgs.Empty)
+        End Sub
+    End Class
+
+    ''' <summary>An option of a combo box.</summary>
+    Public Class RadComboBoxItem
+        Inherits Control
+        Implements IAttributeAccessor
+
+        Private ReadOnly _style As New Style()
+        Private ReadOnly _attributes As New AttributeCollection(New StateBag(True))
+
+        Public Property Text As String = ""
+        Public Property Value As String = ""
+        Public Property ImageUrl As String = ""
+        Public Property CssClass As String = ""
+        Public Property IsSeparator As Boolean
+        Public Property Enabled As Boolean = True
+        Public Property Selected As Boolean
+
+        Public ReadOnly Property Font As FontInfo
+            Get
+                Return _style.Font
+            End Get
+        End Property
+
+        Public ReadOnly Property Attributes As AttributeCollection
+            Get
+                Return _attributes
+            End Get
+        End Property
+
+        Public Function GetAttribute(ByVal key As String) As String Implements IAttributeAccessor.GetAttribute
+            Return _attributes(key)
+        End Function
+
+        Public Sub SetAttribute(ByVal key As String, ByVal value As String) Implements IAttributeAccessor.SetAttribute
+            _attributes(key) = value
+        End Sub
+
+        Friend Sub RenderOption(ByVal writer As HtmlTextWriter)
+            writer.AddAttribute(HtmlTextWriterAttribute.Value, Value, True)
+            If Selected Then writer.AddAttribute(HtmlTextWriterAttribute.Selected, "selected")
+            If IsSeparator OrElse Not Enabled Then writer.AddAttribute(HtmlTextWriterAttribute.Disabled, "disabled")
+            If CssClass <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Class, CssClass)
+            If Font.Italic Then writer.AddStyleAttribute(HtmlTextWriterStyle.FontStyle, "italic")
+            If Font.Bold Then writer.AddStyleAttribute(HtmlTextWriterStyle.FontWeight, "bold")
+            _attributes.AddAttributes(writer)
+            writer.RenderBeginTag(HtmlTextWriterTag.Option)
+            writer.WriteEncodedText(Text)
+            writer.RenderEndTag()
+        End Sub
+    End Class
+
+    Public Class RadComboBoxItemCollection
+        Inherits Collection(Of RadComboBoxItem)
+    End Class
+
+    ''' <summary>A drop-down list: a select of its items. The posted choice is kept; with
+    ''' AutoPostBack a change posts the form back.</summary>
+    Public Class RadComboBox
+        Inherits RadWebControl
+        Implements IPostBackDataHandler
+
+        Public Sub New()
+            MyBase.New(HtmlTextWriterTag.Select)
+        End Sub
+
+        Public ReadOnly Property Items As New RadComboBoxItemCollection()
+        Public Property AutoPostBack As Boolean
+        Public Property EnableScreenBoundaryDetection As Boolean = True
+        Public Property OnClientSelectedIndexChanging As String = ""
+
+        Public Event SelectedIndexChanged As EventHandler
+
+        Public Property SelectedValue As String
+            Get
+                For Each item As RadComboBoxItem In Items
+                    If item.Selected Then Return item.Value
+                Next
+                Return ""
+            End Get
+            Set(ByVal value As String)
+                For Each item As RadComboBoxItem In Items
+                    item.Selected = (item.Value = value)
+                Next
+            End Set
+        End Property
+
+        Protected Overrides Sub AddAttributesToRender(ByVal writer As HtmlTextWriter)
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
+            If AutoPostBack AndAlso Page IsNot Nothing Then
+                writer.AddAttribute(HtmlTextWriterAttribute.Onchange, Page.ClientScript.GetPostBackEventReference(Me, ""))
+            End If
+            MyBase.AddAttributesToRender(writer)
+        End Sub
+
+        Protected Overrides Sub RenderContents(ByVal writer As HtmlTextWriter)
+            For Each item As RadComboBoxItem In Items
+                If item.Visible Then item.RenderOption(writer)
+            Next
+        End Sub
+
+        Public Function LoadPostData(ByVal postDataKey As String, ByVal postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
+            Dim posted As String = postCollection(postDataKey)
+            If posted Is Nothing OrElse posted = SelectedValue Then Return False
+            SelectedValue = posted
+            Return True
+        End Function
+
+        Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
+            RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+        End Sub
+    End Class
+End Namespace
