@@ -14,9 +14,7 @@ Namespace Telerik.Web
         End Sub
 
         Public Shared Function GetWebResourceUrl(ByVal page As Page, ByVal type As Type, ByVal resourceName As String) As String
-            Dim handler As String = "/Telerik.Web.UI.WebResource.axd"
-            If page IsNot Nothing Then handler = page.ResolveUrl("~" & handler)
-            Return handler & "?name=" & HttpUtility.UrlEncode(resourceName)
+            Return VirtualPathUtility.ToAbsolute("~/Telerik.Web.UI.WebResource.axd") & "?name=" & HttpUtility.UrlEncode(resourceName)
         End Function
     End Class
 End Namespace

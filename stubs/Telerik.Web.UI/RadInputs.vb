@@ -2,7 +2,6 @@
 ' page's calls. This file holds the text box and the combo box.
 Imports System.Collections.ObjectModel
 Imports System.Collections.Specialized
-Imports System.Web
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
@@ -102,16 +101,16 @@ Namespace Telerik.Web.UI
         End Sub
 
         Friend Sub RenderOption(ByVal writer As HtmlTextWriter)
-            writer.AddAttribute(HtmlTextWriterAttribute.Value, Value, True)
-            If Selected Then writer.AddAttribute(HtmlTextWriterAttribute.Selected, "selected")
-            If IsSeparator OrElse Not Enabled Then writer.AddAttribute(HtmlTextWriterAttribute.Disabled, "disabled")
-            If CssClass <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Class, CssClass)
-            If Font.Italic Then writer.AddStyleAttribute(HtmlTextWriterStyle.FontStyle, "italic")
-            If Font.Bold Then writer.AddStyleAttribute(HtmlTextWriterStyle.FontWeight, "bold")
-            _attributes.AddAttributes(writer)
-            writer.RenderBeginTag(HtmlTextWriterTag.Option)
+            writer.WriteBeginTag("option")
+            writer.WriteAttribute("value", Value, True)
+            If Selected Then writer.WriteAttribute("selected", "selected")
+            If IsSeparator OrElse Not Enabled Then writer.WriteAttribute("disabled", "disabled")
+            If CssClass <> "" Then writer.WriteAttribute("class", CssClass, True)
+            If Font.Italic OrElse Font.Bold Then writer.WriteAttribute("style", If(Font.Italic, "font-style:italic;", "") & If(Font.Bold, "font-weight:bold;", ""))
+            _attributes.Render(writer)
+            writer.Write(HtmlTextWriter.TagRightChar)
             writer.WriteEncodedText(Text)
-            writer.RenderEndTag()
+            writer.WriteEndTag("option")
         End Sub
     End Class
 

@@ -4,7 +4,6 @@ Imports System.Collections.ObjectModel
 Imports System.Globalization
 Imports System.Web
 Imports System.Web.UI
-Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
     Public Class RadMenuEventArgs
@@ -112,7 +111,7 @@ Namespace Telerik.Web.UI
             _attributes.AddAttributes(writer)
             writer.RenderBeginTag(HtmlTextWriterTag.A)
             If ImageUrl <> "" Then
-                writer.AddAttribute(HtmlTextWriterAttribute.Src, menu.ResolveUrl(ImageUrl))
+                writer.AddAttribute(HtmlTextWriterAttribute.Src, If(ImageUrl.StartsWith("~", StringComparison.Ordinal), VirtualPathUtility.ToAbsolute(ImageUrl), ImageUrl))
                 writer.AddAttribute(HtmlTextWriterAttribute.Alt, "")
                 writer.AddAttribute(HtmlTextWriterAttribute.Class, "rmLeftImage")
                 writer.RenderBeginTag(HtmlTextWriterTag.Img)

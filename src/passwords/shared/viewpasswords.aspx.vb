@@ -1,5 +1,6 @@
 Imports System.Configuration
 Imports System.Data
+Imports System.Web
 Imports System.Web.UI.WebControls
 Imports Telerik.Web.UI
 
@@ -22,6 +23,12 @@ Partial Public Class passwords_Shared_viewpasswords
 
     Private Data As DataSet
     Private List As DataRow
+
+    ''' <summary>
+    ''' Mono's System.Web has no Control.ValidateRequestMode, so the page's setting of it lands here;
+    ''' web.config's pages validateRequest="false" turns request validation off for the page there.
+    ''' </summary>
+    Public Shadows Property ValidateRequestMode As ValidateRequestMode
 
     ''' <summary>
     ''' Nothing in this page sets the session values it reads: a new session takes them from the
