@@ -192,9 +192,6 @@ Namespace Telerik.Web.UI
             End Get
         End Property
 
-        Public Function GetColumn(ByVal uniqueName As String) As GridColumn
-            Return Columns.FindByUniqueName(uniqueName)
-        End Function
     End Class
 
     ''' <summary>A cell of a row: a td holding its column's controls, or its Text.</summary>
@@ -215,13 +212,12 @@ Namespace Telerik.Web.UI
         End Sub
     End Class
 
-    ''' <summary>A data row: a naming container holding a cell per column, rendered as a tr. Its
-    ''' data key values (MasterTableView.DataKeyNames) are kept in view state.</summary>
+    ''' <summary>A data row: a naming container holding a cell per column, rendered as a tr.</summary>
     Public Class GridItem
         Inherits Control
         Implements INamingContainer, IDataItemContainer
 
-        Private ReadOnly _cells As New List(Of GridTableCell)()
+        Friend ReadOnly CellList As New List(Of GridTableCell)()
         Private _dataItem As Object
 
         Friend Sub New(ByVal owner As GridTableView, ByVal index As Integer, ByVal dataItem As Object)
@@ -252,49 +248,16 @@ Namespace Telerik.Web.UI
             End Get
         End Property
 
-        Public ReadOnly Property Cells As IList(Of GridTableCell)
-            Get
-                Return _cells.AsReadOnly()
-            End Get
-        End Property
-
-        ''' <summary>The cell of the column with this UniqueName, or Nothing.</summary>
-        Default Public ReadOnly Property Item(ByVal columnUniqueName As String) As GridTableCell
-            Get
-                For Each cell As GridTableCell In _cells
-                    If String.Equals(cell.Column.UniqueName, columnUniqueName, StringComparison.OrdinalIgnoreCase) Then Return cell
-                Next
-                Return Nothing
-            End Get
-        End Property
-
-        ''' <summary>The value of a data key field (one of DataKeyNames) for this row, also after a
-        ''' postback; Nothing for a null value or a field that is not a key.</summary>
-        Public Function GetDataKeyValue(ByVal keyName As String) As Object
-            Return ViewState("key:" & keyName)
-        End Function
-
         Friend Sub AddCell(ByVal cell As GridTableCell)
-            _cells.Add(cell)
+            CellList.Add(cell)
             Controls.Add(cell)
-        End Sub
-
-        Friend Sub StoreDataKeys(ByVal keyNames As String())
-            If _dataItem Is Nothing OrElse keyNames Is Nothing Then Return
-            Dim properties As PropertyDescriptorCollection = TypeDescriptor.GetProperties(_dataItem)
-            For Each name As String In keyNames
-                Dim prop As PropertyDescriptor = properties.Find(name, True)
-                If prop Is Nothing Then Continue For
-                Dim value As Object = prop.GetValue(_dataItem)
-                ViewState("key:" & name) = If(TypeOf value Is DBNull, Nothing, value)
-            Next
         End Sub
 
         Protected Overrides Sub Render(ByVal writer As HtmlTextWriter)
             writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID)
             writer.AddAttribute(HtmlTextWriterAttribute.Class, If(ItemIndex Mod 2 = 0, "rgRow", "rgAltRow"))
             writer.RenderBeginTag(HtmlTextWriterTag.Tr)
-            For Each cell As GridTableCell In _cells
+            For Each cell As GridTableCell In CellList
                 If Not cell.Column.Visible Then Continue For
                 ' Styles are applied at render time only, after view state is saved.
                 cell.MergeStyle(cell.Column.ItemStyle)
@@ -335,12 +298,6 @@ Namespace Telerik.Web.UI
 
         ''' <summary>A DataTable, DataView, DataSet (its first table), IListSource or IEnumerable.</summary>
         Public Property DataSource As Object
-
-        Public ReadOnly Property Columns As GridColumnCollection
-            Get
-                Return MasterTableView.Columns
-            End Get
-        End Property
 
         Public ReadOnly Property Items As IList(Of GridItem)
             Get
@@ -395,15 +352,14 @@ Namespace Telerik.Web.UI
             item.ID = "i" & index.ToString(CultureInfo.InvariantCulture)
             Controls.Add(item)
             _items.Add(item)
-            For Each column As GridColumn In Columns
+            For Each column As GridColumn In MasterTableView.Columns
                 Dim cell As New GridTableCell(column)
                 item.AddCell(cell)
                 column.InitializeCell(cell, item)
             Next
             If dataItem Is Nothing Then Return
-            item.StoreDataKeys(MasterTableView.DataKeyNames)
             item.DataBind()
-            For Each cell As GridTableCell In item.Cells
+            For Each cell As GridTableCell In item.CellList
                 cell.Column.BindCell(cell, item)
             Next
         End Sub
@@ -424,7 +380,7 @@ Namespace Telerik.Web.UI
             Dim visibleCount As Integer = 0
             writer.RenderBeginTag(HtmlTextWriterTag.Thead)
             writer.RenderBeginTag(HtmlTextWriterTag.Tr)
-            For Each column As GridColumn In Columns
+            For Each column As GridColumn In MasterTableView.Columns
                 If Not column.Visible Then Continue For
                 visibleCount += 1
                 column.HeaderStyle.AddAttributesToRender(writer)

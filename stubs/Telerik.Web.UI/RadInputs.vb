@@ -78,7 +78,6 @@ Namespace Telerik.Web.UI
         Public Property CssClass As String = ""
         Public Property IsSeparator As Boolean
         Public Property Enabled As Boolean = True
-        Public Property Selected As Boolean
 
         Public ReadOnly Property Font As FontInfo
             Get
@@ -103,7 +102,6 @@ Namespace Telerik.Web.UI
         Friend Sub RenderOption(ByVal writer As HtmlTextWriter)
             writer.WriteBeginTag("option")
             writer.WriteAttribute("value", Value, True)
-            If Selected Then writer.WriteAttribute("selected", "selected")
             If IsSeparator OrElse Not Enabled Then writer.WriteAttribute("disabled", "disabled")
             If CssClass <> "" Then writer.WriteAttribute("class", CssClass, True)
             If Font.Italic OrElse Font.Bold Then writer.WriteAttribute("style", If(Font.Italic, "font-style:italic;", "") & If(Font.Bold, "font-weight:bold;", ""))
@@ -118,11 +116,9 @@ Namespace Telerik.Web.UI
         Inherits Collection(Of RadComboBoxItem)
     End Class
 
-    ''' <summary>A drop-down list: a select of its items. The posted choice is kept; with
-    ''' AutoPostBack a change posts the form back.</summary>
+    ''' <summary>A drop-down list: a select of its items; with AutoPostBack a change posts the form back.</summary>
     Public Class RadComboBox
         Inherits RadWebControl
-        Implements IPostBackDataHandler
 
         Public Sub New()
             MyBase.New(HtmlTextWriterTag.Select)
@@ -132,22 +128,6 @@ Namespace Telerik.Web.UI
         Public Property AutoPostBack As Boolean
         Public Property EnableScreenBoundaryDetection As Boolean = True
         Public Property OnClientSelectedIndexChanging As String = ""
-
-        Public Event SelectedIndexChanged As EventHandler
-
-        Public Property SelectedValue As String
-            Get
-                For Each item As RadComboBoxItem In Items
-                    If item.Selected Then Return item.Value
-                Next
-                Return ""
-            End Get
-            Set(ByVal value As String)
-                For Each item As RadComboBoxItem In Items
-                    item.Selected = (item.Value = value)
-                Next
-            End Set
-        End Property
 
         Protected Overrides Sub AddAttributesToRender(ByVal writer As HtmlTextWriter)
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
@@ -161,17 +141,6 @@ Namespace Telerik.Web.UI
             For Each item As RadComboBoxItem In Items
                 If item.Visible Then item.RenderOption(writer)
             Next
-        End Sub
-
-        Public Function LoadPostData(ByVal postDataKey As String, ByVal postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
-            Dim posted As String = postCollection(postDataKey)
-            If posted Is Nothing OrElse posted = SelectedValue Then Return False
-            SelectedValue = posted
-            Return True
-        End Function
-
-        Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
-            RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 End Namespace

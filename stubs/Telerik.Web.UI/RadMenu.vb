@@ -23,25 +23,8 @@ Namespace Telerik.Web.UI
         Public Property OffsetY As Integer
     End Class
 
-    ''' <summary>The items of a menu or of a menu item; each item learns its owner on Add.</summary>
     Public Class RadMenuItemCollection
         Inherits Collection(Of RadMenuItem)
-
-        Private ReadOnly _owner As Object
-
-        Public Sub New(ByVal owner As Object)
-            _owner = owner
-        End Sub
-
-        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As RadMenuItem)
-            item.Owner = _owner
-            MyBase.InsertItem(index, item)
-        End Sub
-
-        Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As RadMenuItem)
-            item.Owner = _owner
-            MyBase.SetItem(index, item)
-        End Sub
     End Class
 
     ''' <summary>A menu entry: a link with its image and text. With PostBack (the default) the link
@@ -53,7 +36,7 @@ Namespace Telerik.Web.UI
         Private ReadOnly _attributes As New AttributeCollection(New StateBag(True))
 
         Public Sub New()
-            Items = New RadMenuItemCollection(Me)
+            Items = New RadMenuItemCollection()
         End Sub
 
         Public Property Text As String = ""
@@ -66,20 +49,6 @@ Namespace Telerik.Web.UI
         Public Property PostBack As Boolean = True
         Public ReadOnly Property GroupSettings As New MenuItemGroupSettings()
         Public ReadOnly Property Items As RadMenuItemCollection
-
-        ''' <summary>The menu or the menu item whose Items hold this item.</summary>
-        Public Property Owner As Object
-
-        ''' <summary>The menu this item belongs to.</summary>
-        Public ReadOnly Property Menu As RadMenu
-            Get
-                Dim o As Object = Owner
-                While TypeOf o Is RadMenuItem
-                    o = DirectCast(o, RadMenuItem).Owner
-                End While
-                Return TryCast(o, RadMenu)
-            End Get
-        End Property
 
         Public ReadOnly Property Attributes As AttributeCollection
             Get
@@ -140,7 +109,7 @@ Namespace Telerik.Web.UI
         Implements IPostBackEventHandler
 
         Public Sub New()
-            Items = New RadMenuItemCollection(Me)
+            Items = New RadMenuItemCollection()
         End Sub
 
         Public ReadOnly Property Items As RadMenuItemCollection

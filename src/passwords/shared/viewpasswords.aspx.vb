@@ -97,34 +97,28 @@ Partial Public Class passwords_Shared_viewpasswords
         Return password
     End Function
 
-    Private Function Column(uniqueName As String) As GridColumn
-        For Each gridColumn As GridColumn In RadGrid1.MasterTableView.Columns
-            If gridColumn.UniqueName = uniqueName Then Return gridColumn
-        Next
-        Return Nothing
-    End Function
-
     ''' <summary>
     ''' Shows RadGrid1's columns as the list's field settings say.
     ''' </summary>
     Private Sub ShowColumns()
+        Dim columns As GridColumnCollection = RadGrid1.MasterTableView.Columns
         For Each field As String In {"UserName", "Description", "AccountType", "Password", "PasswordStrength", "ExpiryDate"}
-            Column(field).Visible = CType(FindControl(field & "_Visible"), CheckBox).Checked
+            columns.FindByUniqueName(field).Visible = CType(FindControl(field & "_Visible"), CheckBox).Checked
         Next
-        Column("URLColumn2").Visible = URL_Visible.Checked
+        columns.FindByUniqueName("URLColumn2").Visible = URL_Visible.Checked
         ' A generic field shows in the one column of its field type, headed by its label.
         For number As Integer = 1 To 10
             Dim field As String = "GenericField" & number
             For Each suffix As String In {"", "Password", "URL1", "URL2", "Date"}
-                Column(field & suffix).Visible = False
+                columns.FindByUniqueName(field & suffix).Visible = False
             Next
             If Not CType(FindControl(field & "_Visible"), CheckBox).Checked Then Continue For
             Dim shown As GridColumn = Nothing
             Select Case CType(FindControl(field & "FieldType"), TextBox).Text
-                Case "Text" : shown = Column(field)
-                Case "Password" : shown = Column(field & "Password")
-                Case "URL" : shown = Column(field & "URL2")
-                Case "Date" : shown = Column(field & "Date")
+                Case "Text" : shown = columns.FindByUniqueName(field)
+                Case "Password" : shown = columns.FindByUniqueName(field & "Password")
+                Case "URL" : shown = columns.FindByUniqueName(field & "URL2")
+                Case "Date" : shown = columns.FindByUniqueName(field & "Date")
             End Select
             If shown Is Nothing Then Continue For
             shown.Visible = True
