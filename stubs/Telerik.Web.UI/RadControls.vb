@@ -71,6 +71,23 @@ Namespace Telerik.Web.UI
         Public Property Skin As String = ""
     End Class
 
+    ''' <summary>An item of a combo box or a menu: a control whose attributes the page sets through
+    ''' IAttributeAccessor and that renders them with its own tag.</summary>
+    Public MustInherit Class ControlItem
+        Inherits Control
+        Implements IAttributeAccessor
+
+        Public ReadOnly Property Attributes As New AttributeCollection(New StateBag(True))
+
+        Public Function GetAttribute(ByVal key As String) As String Implements IAttributeAccessor.GetAttribute
+            Return Attributes(key)
+        End Function
+
+        Public Sub SetAttribute(ByVal key As String, ByVal value As String) Implements IAttributeAccessor.SetAttribute
+            Attributes(key) = value
+        End Sub
+    End Class
+
     ''' <summary>A container: a div (a span when RenderMode is Inline) with its children.</summary>
     Public Class RadAjaxPanel
         Inherits RadWebControl

@@ -66,11 +66,9 @@ Namespace Telerik.Web.UI
 
     ''' <summary>An option of a combo box.</summary>
     Public Class RadComboBoxItem
-        Inherits Control
-        Implements IAttributeAccessor
+        Inherits ControlItem
 
         Private ReadOnly _style As New Style()
-        Private ReadOnly _attributes As New AttributeCollection(New StateBag(True))
 
         Public Property Text As String = ""
         Public Property Value As String = ""
@@ -85,27 +83,13 @@ Namespace Telerik.Web.UI
             End Get
         End Property
 
-        Public ReadOnly Property Attributes As AttributeCollection
-            Get
-                Return _attributes
-            End Get
-        End Property
-
-        Public Function GetAttribute(ByVal key As String) As String Implements IAttributeAccessor.GetAttribute
-            Return _attributes(key)
-        End Function
-
-        Public Sub SetAttribute(ByVal key As String, ByVal value As String) Implements IAttributeAccessor.SetAttribute
-            _attributes(key) = value
-        End Sub
-
         Friend Sub RenderOption(ByVal writer As HtmlTextWriter)
             writer.WriteBeginTag("option")
             writer.WriteAttribute("value", Value, True)
             If IsSeparator OrElse Not Enabled Then writer.WriteAttribute("disabled", "disabled")
             If CssClass <> "" Then writer.WriteAttribute("class", CssClass, True)
             If Font.Italic OrElse Font.Bold Then writer.WriteAttribute("style", If(Font.Italic, "font-style:italic;", "") & If(Font.Bold, "font-weight:bold;", ""))
-            _attributes.Render(writer)
+            Attributes.Render(writer)
             writer.Write(HtmlTextWriter.TagRightChar)
             writer.WriteEncodedText(Text)
             writer.WriteEndTag("option")

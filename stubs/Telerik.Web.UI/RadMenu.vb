@@ -30,10 +30,8 @@ Namespace Telerik.Web.UI
     ''' <summary>A menu entry: a link with its image and text. With PostBack (the default) the link
     ''' posts back to the menu, which raises ItemClick; otherwise it only holds its sub-items.</summary>
     Public Class RadMenuItem
-        Inherits Control
-        Implements IAttributeAccessor
+        Inherits ControlItem
 
-        Private ReadOnly _attributes As New AttributeCollection(New StateBag(True))
 
         Public Sub New()
             Items = New RadMenuItemCollection()
@@ -50,20 +48,6 @@ Namespace Telerik.Web.UI
         Public ReadOnly Property GroupSettings As New MenuItemGroupSettings()
         Public ReadOnly Property Items As RadMenuItemCollection
 
-        Public ReadOnly Property Attributes As AttributeCollection
-            Get
-                Return _attributes
-            End Get
-        End Property
-
-        Public Function GetAttribute(ByVal key As String) As String Implements IAttributeAccessor.GetAttribute
-            Return _attributes(key)
-        End Function
-
-        Public Sub SetAttribute(ByVal key As String, ByVal value As String) Implements IAttributeAccessor.SetAttribute
-            _attributes(key) = value
-        End Sub
-
         Friend Sub RenderItem(ByVal writer As HtmlTextWriter, ByVal menu As RadMenu, ByVal path As String)
             Dim hasChildren As Boolean = False
             For Each child As RadMenuItem In Items
@@ -77,7 +61,7 @@ Namespace Telerik.Web.UI
             ElseIf hasChildren Then
                 writer.AddAttribute(HtmlTextWriterAttribute.Onclick, "var g=this.parentNode.getElementsByTagName('ul')[0];g.style.display=g.style.display=='none'?'':'none';return false;")
             End If
-            _attributes.AddAttributes(writer)
+            Attributes.AddAttributes(writer)
             writer.RenderBeginTag(HtmlTextWriterTag.A)
             If ImageUrl <> "" Then
                 writer.AddAttribute(HtmlTextWriterAttribute.Src, If(ImageUrl.StartsWith("~", StringComparison.Ordinal), VirtualPathUtility.ToAbsolute(ImageUrl), ImageUrl))
