@@ -12,7 +12,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim container As GridItem
         Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         container = CType(literal.BindingContainer, GridItem)
-        literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("GenericField4")), CultureInfo.CurrentCulture))
+        literal.SetDataBoundString(0, Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField4")), CultureInfo.CurrentCulture))
         literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField4").ToString()) Is DBNull.Value Or DataBinder.Eval(container.DataItem, "GenericField4").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Me.Eval("GenericField4"))), CultureInfo.CurrentCulture))
     End Sub
 
@@ -207,7 +207,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim container As GridItem
         Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         container = CType(literal.BindingContainer, GridItem)
-        literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("GenericField5")), CultureInfo.CurrentCulture))
+        literal.SetDataBoundString(0, Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField5")), CultureInfo.CurrentCulture))
         literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField5").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
     End Sub
 
@@ -296,7 +296,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim container As GridItem
         Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         container = CType(literal.BindingContainer, GridItem)
-        literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("GenericField5")), CultureInfo.CurrentCulture))
+        literal.SetDataBoundString(0, Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField5")), CultureInfo.CurrentCulture))
         literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField5").ToString()) Is DBNull.Value Or DataBinder.Eval(container.DataItem, "GenericField5").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Me.Eval("GenericField5"))), CultureInfo.CurrentCulture))
     End Sub
 

@@ -125,7 +125,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control292(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl = CType(sender,Global.System.Web.UI.DataBoundLiteralControl)
         Dim Container As Global.Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer,Global.Telerik.Web.UI.GridItem)
-        __ctrl.SetDataBoundString(0, Convert.ToString( HttpUtility.HtmlEncode(Eval("GenericField6"))  , System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(0, Convert.ToString( EncodeForScriptHref(Eval("GenericField6"))  , System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(1, Convert.ToString( IIf(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField6").ToString) = "","none","block")  , System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -215,7 +215,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control297(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl = CType(sender,Global.System.Web.UI.DataBoundLiteralControl)
         Dim Container As Global.Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer,Global.Telerik.Web.UI.GridItem)
-        __ctrl.SetDataBoundString(0, Convert.ToString( HttpUtility.HtmlEncode(Eval("GenericField6"))  , System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(0, Convert.ToString( EncodeForScriptHref(Eval("GenericField6"))  , System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(1, Convert.ToString( IIf(CObj(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField6").ToString)) Is System.DBNull.Value Or DataBinder.Eval(Container.DataItem, "GenericField6").ToString = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("GenericField6")))  , System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 

@@ -134,7 +134,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         target = CType(sender,System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.SetDataBoundString(0, Convert.ToString( HttpUtility.HtmlEncode(Eval("GenericField8")  ),System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, Convert.ToString( EncodeForScriptHref(Eval("GenericField8")  ),System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString( IIf(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField8").ToString) Is System.DBNull.Value Or DataBinder.Eval(Container.DataItem, "GenericField8").ToString = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("GenericField8"))) ,System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -445,7 +445,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         target = CType(sender,System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.SetDataBoundString(0, Convert.ToString( HttpUtility.HtmlEncode(Eval("GenericField9")  ), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, Convert.ToString( EncodeForScriptHref(Eval("GenericField9")  ), System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString( IIf(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField9").ToString) = "", "none","block") ,System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 

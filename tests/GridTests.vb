@@ -1,3 +1,4 @@
+Imports System.Data
 Imports System.Net
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -134,6 +135,46 @@ Public Class GridTests
         Assert.NotEqual(image(3), image(4))
         Assert.DoesNotContain("spacer", image(3))
     End Sub
+
+    ''' <summary>
+    ''' Every URL field's link, the URL column's and each generic field's, opens the stored address
+    ''' as it is: its quote ends no script string and its escaped slash stays escaped.
+    ''' </summary>
+    <Fact>
+    Public Sub UrlLinks_OpenTheStoredAddress()
+        Const address As String = "https://example.com/find?q=O'Brien&path=a%2Fb"
+        Dim data = TestData.Standard()
+        Dim list As DataRow = data.Tables("PasswordLists").Rows(0)
+        TestData.Add(data, "Passwords", "PasswordID", 4, "Title", "Delta Docs", "Password", "Dd4docs", "URL", address)
+        For n As Integer = 1 To 10
+            list("GenericField" & n & "_Visible") = True
+            list("GenericField" & n & "FieldType") = "URL"
+            data.Tables("Passwords").Select("PasswordID = 4")(0)("GenericField" & n) = address
+        Next
+        Plain.WriteData(data)
+        Dim page As New Browser(Plain)
+        page.Get()
+        Dim links = Regex.Matches(page.GridRows("RadGrid1")(3), "href=""javascript: (MM_openBrWindow[^""]*)""").Cast(Of Match).ToList()
+        Assert.Equal(11, links.Count)
+        For Each link As Match In links
+            Assert.Equal(address, Opened(link.Groups(1).Value))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The address that a javascript: link's MM_openBrWindow call is given, run by node as a browser
+    ''' runs the link: the attribute's text, percent-decoded.
+    ''' </summary>
+    Private Shared Function Opened(href As String) As String
+        Dim file As String = IO.Path.GetTempFileName() & ".js"
+        IO.File.WriteAllText(file, "function MM_openBrWindow(url) { process.stdout.write(url); }" & vbLf & Uri.UnescapeDataString(WebUtility.HtmlDecode(href)))
+        Using node As Process = Process.Start(New ProcessStartInfo("/usr/bin/node", file) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Dim output As String = node.StandardOutput.ReadToEnd()
+            node.WaitForExit()
+            IO.File.Delete(file)
+            Return output
+        End Using
+    End Function
 
     ''' <summary>The strength text in the hiddenValues of a cell's masked button.</summary>
     Private Shared Function StrengthText(cell As String) As String
