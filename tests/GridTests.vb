@@ -146,10 +146,11 @@ Public Class GridTests
         Dim data = TestData.Standard()
         Dim list As DataRow = data.Tables("PasswordLists").Rows(0)
         TestData.Add(data, "Passwords", "PasswordID", 4, "Title", "Delta Docs", "Password", "Dd4docs", "URL", address)
+        Dim delta As DataRow = data.Tables("Passwords").Select("PasswordID = 4")(0)
         For n As Integer = 1 To 10
             list("GenericField" & n & "_Visible") = True
             list("GenericField" & n & "FieldType") = "URL"
-            data.Tables("Passwords").Select("PasswordID = 4")(0)("GenericField" & n) = address
+            delta("GenericField" & n) = address
         Next
         Plain.WriteData(data)
         Dim page As New Browser(Plain)
