@@ -85,13 +85,9 @@ Namespace ASP
             Dim container As GridItem
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             container = CType(target.BindingContainer, GridItem)
-            target.SetDataBoundString(0, Convert.ToString(ToScriptLinkArgument(Eval("URL")), CultureInfo.CurrentCulture))
+            target.SetDataBoundString(0, Convert.ToString(EncodeForScriptHref(Eval("URL")), CultureInfo.CurrentCulture))
             target.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
         End Sub
-
-        Private Shared Function ToScriptLinkArgument(ByVal value As Object) As String
-            Return HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(value, CultureInfo.InvariantCulture)).Replace("%", "%25"))
-        End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control374() As Image
@@ -178,7 +174,7 @@ Namespace ASP
             Dim container As GridItem
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             container = CType(target.BindingContainer, GridItem)
-            target.SetDataBoundString(0, Convert.ToString(ToScriptLinkArgument(Eval("URL")), CultureInfo.CurrentCulture))
+            target.SetDataBoundString(0, Convert.ToString(EncodeForScriptHref(Eval("URL")), CultureInfo.CurrentCulture))
             target.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("URL"))), CultureInfo.CurrentCulture))
         End Sub
 

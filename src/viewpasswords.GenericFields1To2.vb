@@ -206,17 +206,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer, Telerik.Web.UI.GridItem)
-        __ctrl.SetDataBoundString(0, Global.System.Convert.ToString((EncodeScriptUrlArgument(Me.Eval("GenericField1"))), Global.System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(0, Global.System.Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField1")), Global.System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(1, Global.System.Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField1").ToString) = "", "none", "block"), Global.System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub
-
-    Private Shared Function EncodeScriptUrlArgument(ByVal value As Object) As String
-
-        Dim text As String = Global.System.Convert.ToString(value, Global.System.Globalization.CultureInfo.InvariantCulture)
-        Return HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(text).Replace("%", "\u0025"))
-
-    End Function
 
     '''<summary>
     '''__BuildControl__control208 control.
@@ -367,7 +360,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer, Telerik.Web.UI.GridItem)
-        __ctrl.SetDataBoundString(0, Global.System.Convert.ToString((EncodeScriptUrlArgument(Me.Eval("GenericField1"))), Global.System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(0, Global.System.Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField1")), Global.System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(1, Global.System.Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField1").ToString) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField1").ToString) = "", "&nbsp;", HttpUtility.HtmlEncode(Me.Eval("GenericField1"))), Global.System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub

@@ -55,7 +55,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim container As Telerik.Web.UI.GridItem
         Dim literal As System.Web.UI.DataBoundLiteralControl = DirectCast(sender, System.Web.UI.DataBoundLiteralControl)
         container = DirectCast(literal.BindingContainer, Telerik.Web.UI.GridItem)
-        literal.SetDataBoundString(0, System.Convert.ToString(EncodeWindowUrlArgument(Me.Eval("GenericField2")), System.Globalization.CultureInfo.CurrentCulture))
+        literal.SetDataBoundString(0, System.Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField2")), System.Globalization.CultureInfo.CurrentCulture))
         literal.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(container.DataItem, "GenericField2").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -144,7 +144,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim container As Telerik.Web.UI.GridItem
         Dim literal As System.Web.UI.DataBoundLiteralControl = DirectCast(sender, System.Web.UI.DataBoundLiteralControl)
         container = DirectCast(literal.BindingContainer, Telerik.Web.UI.GridItem)
-        literal.SetDataBoundString(0, System.Convert.ToString(EncodeWindowUrlArgument(Me.Eval("GenericField2")), System.Globalization.CultureInfo.CurrentCulture))
+        literal.SetDataBoundString(0, System.Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField2")), System.Globalization.CultureInfo.CurrentCulture))
         literal.SetDataBoundString(1, System.Convert.ToString(IIf(CObj(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(container.DataItem, "GenericField2").ToString())) Is System.DBNull.Value Or System.Web.UI.DataBinder.Eval(container.DataItem, "GenericField2").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField2"))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -325,7 +325,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim container As Telerik.Web.UI.GridItem
         Dim literal As System.Web.UI.DataBoundLiteralControl = DirectCast(sender, System.Web.UI.DataBoundLiteralControl)
         container = DirectCast(literal.BindingContainer, Telerik.Web.UI.GridItem)
-        literal.SetDataBoundString(0, System.Convert.ToString(EncodeWindowUrlArgument(Me.Eval("GenericField3")), System.Globalization.CultureInfo.CurrentCulture))
+        literal.SetDataBoundString(0, System.Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField3")), System.Globalization.CultureInfo.CurrentCulture))
         literal.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(container.DataItem, "GenericField3").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -340,11 +340,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         CType(image, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
         AddHandler image.DataBinding, AddressOf Me.__DataBinding__control242
         Return image
-    End Function
-
-    Private Shared Function EncodeWindowUrlArgument(ByVal value As Object) As String
-        Dim text As String = System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(value, System.Globalization.CultureInfo.InvariantCulture))
-        Return System.Web.HttpUtility.HtmlEncode(text.Replace("%", "%25"))
     End Function
 
 End Class

@@ -87,15 +87,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control246(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender,System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.SetDataBoundString(0, Convert.ToString(ToScriptUrlArgument(Me.Eval("GenericField3")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField3")), System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"GenericField3").ToString()) Is System.DBNull.Value Or DataBinder.Eval(Container.DataItem,"GenericField3").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField3"))), System.Globalization.CultureInfo.CurrentCulture))
     
     End Sub
-    
-    Private Shared Function ToScriptUrlArgument(ByVal value As Object) As String
-        Dim text As String = System.Web.HttpUtility.JavaScriptStringEncode(Convert.ToString(value, System.Globalization.CultureInfo.CurrentCulture))
-        Return System.Web.HttpUtility.HtmlEncode(text.Replace("%", "%25"))
-    End Function
     
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control245(ByVal __ctrl As System.Web.UI.Control)
@@ -296,7 +291,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control258(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender,System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.SetDataBoundString(0, Convert.ToString(ToScriptUrlArgument(Me.Eval("GenericField4")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField4")), System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"GenericField4").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     
     End Sub

@@ -102,7 +102,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         targetControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(targetControl.BindingContainer, Telerik.Web.UI.GridItem)
-        targetControl.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField7")), System.Globalization.CultureInfo.CurrentCulture))
+        targetControl.SetDataBoundString(0, System.Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField7")), System.Globalization.CultureInfo.CurrentCulture))
         targetControl.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField7").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -267,7 +267,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         targetControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(targetControl.BindingContainer, Telerik.Web.UI.GridItem)
-        targetControl.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField7")), System.Globalization.CultureInfo.CurrentCulture))
+        targetControl.SetDataBoundString(0, System.Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField7")), System.Globalization.CultureInfo.CurrentCulture))
         targetControl.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField7").ToString()) Is DBNull.Value Or System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField7").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField7"))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -606,7 +606,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         targetControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(targetControl.BindingContainer, Telerik.Web.UI.GridItem)
-        targetControl.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField8")), System.Globalization.CultureInfo.CurrentCulture))
+        targetControl.SetDataBoundString(0, System.Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField8")), System.Globalization.CultureInfo.CurrentCulture))
         targetControl.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField8").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -631,11 +631,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         __BuildControl__control327 = __ctrl
 
-    End Function
-
-    Private Shared Function ScriptUrlArgument(ByVal value As Object) As String
-        Dim text As String = System.Convert.ToString(value, System.Globalization.CultureInfo.InvariantCulture)
-        Return System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(text).Replace("%", "%25"))
     End Function
 
 End Class
