@@ -90,7 +90,7 @@ Namespace ASP
         Private Function __BuildControl__control6() As RadCodeBlock
             Dim __ctrl As RadCodeBlock
             __ctrl = New RadCodeBlock()
-            CType(__ctrl, System.Web.UI.Control).SetRenderMethodDelegate(New RenderMethod(AddressOf Me.__Render__control6))
+            __ctrl.SetRenderMethodDelegate(New RenderMethod(AddressOf Me.__Render__control6))
             Return __ctrl
         End Function
 
@@ -108,8 +108,8 @@ Namespace ASP
             Dim __ctrl As RadCodeBlock
             __ctrl = New RadCodeBlock()
             Me.RadCodeBlock1 = __ctrl
-            CType(__ctrl, System.Web.UI.Control).ID = "RadCodeBlock1"
-            CType(__ctrl, System.Web.UI.Control).SetRenderMethodDelegate(New RenderMethod(AddressOf Me.__RenderRadCodeBlock1))
+            __ctrl.ID = "RadCodeBlock1"
+            __ctrl.SetRenderMethodDelegate(New RenderMethod(AddressOf Me.__RenderRadCodeBlock1))
             Return __ctrl
         End Function
 
@@ -126,7 +126,7 @@ Namespace ASP
             ' the focus code is emitted unless the caller passes true.
             If Request.QueryString("QuickNav") <> "true" Then
                 __w.Write(" //we only do this if we haven't navigated from the Quick Navigation listbox in /navigation/passwords.aspx" & vbCrLf & "                    var comboBox = $find(""")
-                __w.Write(CType(RadComboBox1, System.Web.UI.Control).ClientID)
+                __w.Write(RadComboBox1.ClientID)
                 __w.Write(""");" & vbCrLf & "                    comboBox.focus();" & vbCrLf & "                    ")
             End If
             ' The closing of the setTimeout call is written outside the QuickNav test. This keeps
@@ -163,15 +163,15 @@ Namespace ASP
             Me.WriteUTF8ResourceString(__w, 11052, 2714, True)
             ' Script must use the rendered ClientID, not the server ID. Inside the master page's
             ' content area the two can differ, and $find only resolves the rendered one.
-            __w.Write(CType(RadAjaxManager1, System.Web.UI.Control).ClientID)
+            __w.Write(RadAjaxManager1.ClientID)
             Me.WriteUTF8ResourceString(__w, 13766, 495, True)
-            __w.Write(CType(RadAjaxManager1, System.Web.UI.Control).ClientID)
+            __w.Write(RadAjaxManager1.ClientID)
             Me.WriteUTF8ResourceString(__w, 14261, 412, True)
-            __w.Write(CType(RadAjaxManager1, System.Web.UI.Control).ClientID)
+            __w.Write(RadAjaxManager1.ClientID)
             __w.Write(""").ajaxRequest(arg3);" & vbCrLf & "    }" & vbCrLf & vbCrLf & "    function filterUserID(UserID) {" & vbCrLf & "        var RecentActivity_Visible = '")
             __w.Write(Session("RecentActivity_Visible"))
             Me.WriteUTF8ResourceString(__w, 14673, 373, True)
-            __w.Write(CType(RadAjaxManager1, System.Web.UI.Control).ClientID)
+            __w.Write(RadAjaxManager1.ClientID)
             Me.WriteUTF8ResourceString(__w, 15046, 881, False)
             __w.Write(Session("PasswordListID"))
             Me.WriteUTF8ResourceString(__w, 15927, 4626, False)
@@ -245,10 +245,10 @@ Namespace ASP
             Dim __ctrl As RadScriptManager
             __ctrl = New RadScriptManager()
             Me.RadScriptManager1 = __ctrl
-            CType(__ctrl, System.Web.UI.Control).ID = "RadScriptManager1"
+            __ctrl.ID = "RadScriptManager1"
             ' AsyncPostBackTimeout is in seconds, so 3600 lets a partial postback run for up to
             ' one hour before the client gives up.
-            CType(__ctrl, ScriptManager).AsyncPostBackTimeout = 3600
+            __ctrl.AsyncPostBackTimeout = 3600
             Return __ctrl
         End Function
 
@@ -257,12 +257,12 @@ Namespace ASP
             Dim __ctrl As RadFilter
             __ctrl = New RadFilter()
             Me.RadFilter1 = __ctrl
-            CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
-            CType(__ctrl, System.Web.UI.Control).ID = "RadFilter1"
+            __ctrl.ApplyStyleSheetSkin(Me)
+            __ctrl.ID = "RadFilter1"
             ' The filter is tied to the grid by its ID string, so renaming RadGrid1 requires
             ' changing this value. Visible is set to False, so the filter does not render itself.
             __ctrl.FilterContainerID = "RadGrid1"
-            CType(__ctrl, RadWebControl).Visible = False
+            __ctrl.Visible = False
             Return __ctrl
         End Function
 
@@ -643,8 +643,8 @@ Namespace ASP
             Dim __ctrl As RadAjaxManager
             __ctrl = New RadAjaxManager()
             Me.RadAjaxManager1 = __ctrl
-            CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
-            CType(__ctrl, System.Web.UI.Control).ID = "RadAjaxManager1"
+            __ctrl.ApplyStyleSheetSkin(Me)
+            __ctrl.ID = "RadAjaxManager1"
             Me.__BuildControl__control7(__ctrl.ClientEvents)
             __ctrl.EnableOverlay = False
             __ctrl.DefaultLoadingPanelID = "RadAjaxLoadingPanel1"

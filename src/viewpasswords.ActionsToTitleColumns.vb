@@ -10,7 +10,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control164() As Global.Telerik.Web.UI.RadMenuItem
-        Dim ctrl As Global.Telerik.Web.UI.RadMenuItem
         Dim __ctrl As Global.Telerik.Web.UI.RadMenuItem
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem()
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -18,8 +17,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.Text = "View Individual Password Permissions"
         __ctrl.ImageUrl = "~/images/black-user-accounts-16.png"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "cursor: pointer;")
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -30,7 +28,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control165() As Global.Telerik.Web.UI.RadMenuItem
-        Dim ctrl As Global.Telerik.Web.UI.RadMenuItem
         Dim __ctrl As Global.Telerik.Web.UI.RadMenuItem
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem()
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -39,8 +36,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.ImageUrl = "~/images/black-link-16.png"
         __ctrl.Visible = False
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "cursor: pointer;")
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -51,7 +47,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control166() As Global.Telerik.Web.UI.RadMenuItem
-        Dim ctrl As Global.Telerik.Web.UI.RadMenuItem
         Dim __ctrl As Global.Telerik.Web.UI.RadMenuItem
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem()
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -59,8 +54,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.Text = "View Password Reset Dependencies"
         __ctrl.ImageUrl = "~/images/black-upgrade-16.png"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "cursor: pointer;")
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -71,7 +65,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control167() As Global.Telerik.Web.UI.RadMenuItem
-        Dim ctrl As Global.Telerik.Web.UI.RadMenuItem
         Dim __ctrl As Global.Telerik.Web.UI.RadMenuItem
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem()
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -80,8 +73,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.ImageUrl = "~/images/black-unlink-16.png"
         __ctrl.Visible = False
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "cursor: pointer;")
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -92,7 +84,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control168() As Global.Telerik.Web.UI.RadMenuItem
-        Dim ctrl As Global.Telerik.Web.UI.RadMenuItem
         Dim __ctrl As Global.Telerik.Web.UI.RadMenuItem
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem()
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -101,8 +92,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.ImageUrl = "~/images/black-unlink-16.png"
         __ctrl.Visible = False
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "cursor: pointer;")
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -171,7 +161,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control151() As Global.Telerik.Web.UI.RadMenuItem
-        Dim ctrl As Global.Telerik.Web.UI.RadMenuItem
         Dim __ctrl As Global.Telerik.Web.UI.RadMenuItem
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem()
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -184,8 +173,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.ExpandedImageUrl = "~/images/action3_expanded.png"
         __ctrl.Value = "RootMenu"
         Me.__BuildControl__control152(__ctrl.Items)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -209,7 +197,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control149() As Global.Telerik.Web.UI.RadMenu
-        Dim ctrl As Global.Telerik.Web.UI.RadMenu
         Dim __ctrl As Global.Telerik.Web.UI.RadMenu
         __ctrl = New Global.Telerik.Web.UI.RadMenu()
         __ctrl.TemplateControl = Me
@@ -226,8 +213,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-left: 15px; z-index: 10;")
         Me.__BuildControl__control150(__ctrl.Items)
         AddHandler __ctrl.ItemClick, AddressOf Me.RadMenu1_ItemClick
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -254,19 +240,17 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control147() As Global.Telerik.Web.UI.GridTemplateColumn
-        Dim ctrl As Global.Telerik.Web.UI.GridTemplateColumn
         Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
         __ctrl.ItemTemplate = New Global.System.Web.UI.CompiledBindableTemplateBuilder(New Global.System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control148), Nothing)
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).UniqueName = "ActionsColumn"
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).HeaderText = "Actions"
-        CType(__ctrl, Global.Telerik.Web.UI.GridEditableColumn).AllowFiltering = False
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).HeaderStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Center
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).ItemStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Left
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).HeaderStyle.Width = Global.System.Web.UI.WebControls.Unit.Pixel(60)
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).ItemStyle.Width = Global.System.Web.UI.WebControls.Unit.Pixel(60)
-        ctrl = __ctrl
-        Return ctrl
+        __ctrl.UniqueName = "ActionsColumn"
+        __ctrl.HeaderText = "Actions"
+        __ctrl.AllowFiltering = False
+        __ctrl.HeaderStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Center
+        __ctrl.ItemStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Left
+        __ctrl.HeaderStyle.Width = Global.System.Web.UI.WebControls.Unit.Pixel(60)
+        __ctrl.ItemStyle.Width = Global.System.Web.UI.WebControls.Unit.Pixel(60)
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -277,14 +261,12 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control171() As Global.System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(1, 1)
         __ctrl.TemplateControl = Me
         __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.Constants.vbCrLf & "                                            ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control171
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     Public Sub __DataBind__control171(ByVal sender As Object, ByVal e As Global.System.EventArgs)
@@ -327,24 +309,22 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control169() As Global.Telerik.Web.UI.GridTemplateColumn
-        Dim ctrl As Global.Telerik.Web.UI.GridTemplateColumn
         Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
         __ctrl.ItemTemplate = New Global.System.Web.UI.CompiledBindableTemplateBuilder(New Global.System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control170), Nothing)
         __ctrl.DataField = "PasswordID"
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).UniqueName = "PasswordID"
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).SortExpression = "PasswordID"
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).HeaderText = "PasswordID"
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).DataType = GetType(Integer)
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).HeaderStyle.Width = Global.System.Web.UI.WebControls.Unit.Pixel(60)
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).HeaderStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Center
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).ItemStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Center
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).HeaderStyle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255,Byte),Integer), CType(CType(51,Byte),Integer), CType(CType(51,Byte),Integer))
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).ItemStyle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255,Byte),Integer), CType(CType(51,Byte),Integer), CType(CType(51,Byte),Integer))
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).Visible = False
-        Me.__BuildControl__control172(CType(__ctrl, Global.Telerik.Web.UI.GridColumn).ItemStyle)
-        ctrl = __ctrl
-        Return ctrl
+        __ctrl.UniqueName = "PasswordID"
+        __ctrl.SortExpression = "PasswordID"
+        __ctrl.HeaderText = "PasswordID"
+        __ctrl.DataType = GetType(Integer)
+        __ctrl.HeaderStyle.Width = Global.System.Web.UI.WebControls.Unit.Pixel(60)
+        __ctrl.HeaderStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Center
+        __ctrl.ItemStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Center
+        __ctrl.HeaderStyle.ForeColor = System.Drawing.Color.FromArgb(255, 51, 51)
+        __ctrl.ItemStyle.ForeColor = System.Drawing.Color.FromArgb(255, 51, 51)
+        __ctrl.Visible = False
+        Me.__BuildControl__control172(__ctrl.ItemStyle)
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -355,17 +335,15 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control173() As Global.Telerik.Web.UI.GridClientSelectColumn
-        Dim ctrl As Global.Telerik.Web.UI.GridClientSelectColumn
         Dim __ctrl As Global.Telerik.Web.UI.GridClientSelectColumn
         __ctrl = New Global.Telerik.Web.UI.GridClientSelectColumn()
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).UniqueName = "ClientSelectColumn"
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).HeaderStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Center
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).ItemStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Center
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).HeaderStyle.Width = Global.System.Web.UI.WebControls.Unit.Pixel(30)
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).ItemStyle.Width = Global.System.Web.UI.WebControls.Unit.Pixel(30)
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).Display = False
-        ctrl = __ctrl
-        Return ctrl
+        __ctrl.UniqueName = "ClientSelectColumn"
+        __ctrl.HeaderStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Center
+        __ctrl.ItemStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Center
+        __ctrl.HeaderStyle.Width = Global.System.Web.UI.WebControls.Unit.Pixel(30)
+        __ctrl.ItemStyle.Width = Global.System.Web.UI.WebControls.Unit.Pixel(30)
+        __ctrl.Display = False
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -376,12 +354,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control177() As Global.System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(1, 1)
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control177
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     Public Sub __DataBind__control177(ByVal sender As Object, ByVal e As Global.System.EventArgs)
@@ -400,7 +376,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control176() As Global.System.Web.UI.WebControls.LinkButton
-        Dim ctrl As Global.System.Web.UI.WebControls.LinkButton
         Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
         __ctrl = New Global.System.Web.UI.WebControls.LinkButton()
         __ctrl.TemplateControl = Me
@@ -413,8 +388,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control176
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     Public Sub __DataBinding__control176(ByVal sender As Object, ByVal e As Global.System.EventArgs)
@@ -433,7 +407,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control178() As Global.System.Web.UI.WebControls.Image
-        Dim ctrl As Global.System.Web.UI.WebControls.Image
         Dim __ctrl As Global.System.Web.UI.WebControls.Image
         __ctrl = New Global.System.Web.UI.WebControls.Image()
         __ctrl.TemplateControl = Me
@@ -444,8 +417,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.Height = Global.System.Web.UI.WebControls.Unit.Pixel(14)
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: middle;")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control178
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     Public Sub __DataBinding__control178(ByVal sender As Object, ByVal e As Global.System.EventArgs)
@@ -465,7 +437,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control179() As Global.Telerik.Web.UI.RadToolTip
-        Dim ctrl As Global.Telerik.Web.UI.RadToolTip
         Dim __ctrl As Global.Telerik.Web.UI.RadToolTip
         __ctrl = New Global.Telerik.Web.UI.RadToolTip()
         __ctrl.TemplateControl = Me
@@ -477,8 +448,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.Position = Global.Telerik.Web.UI.ToolTipPosition.BottomLeft
         __ctrl.Skin = "Silk"
         __ctrl.Sticky = True
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -489,7 +459,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control180() As Global.System.Web.UI.WebControls.Image
-        Dim ctrl As Global.System.Web.UI.WebControls.Image
         Dim __ctrl As Global.System.Web.UI.WebControls.Image
         __ctrl = New Global.System.Web.UI.WebControls.Image()
         __ctrl.TemplateControl = Me
@@ -501,8 +470,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: middle;")
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", "Favorite Password")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control180
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     Public Sub __DataBinding__control180(ByVal sender As Object, ByVal e As Global.System.EventArgs)
@@ -522,7 +490,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control181() As Global.System.Web.UI.WebControls.ImageButton
-        Dim ctrl As Global.System.Web.UI.WebControls.ImageButton
         Dim __ctrl As Global.System.Web.UI.WebControls.ImageButton
         __ctrl = New Global.System.Web.UI.WebControls.ImageButton()
         __ctrl.TemplateControl = Me
@@ -535,8 +502,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: middle;")
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", "Click to view documents")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control181
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     Public Sub __DataBinding__control181(ByVal sender As Object, ByVal e As Global.System.EventArgs)
@@ -557,7 +523,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control182() As Global.System.Web.UI.WebControls.ImageButton
-        Dim ctrl As Global.System.Web.UI.WebControls.ImageButton
         Dim __ctrl As Global.System.Web.UI.WebControls.ImageButton
         __ctrl = New Global.System.Web.UI.WebControls.ImageButton()
         __ctrl.TemplateControl = Me
@@ -570,8 +535,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", "Click to view Linked Passwords")
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: middle;")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control182
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
 End Class

@@ -145,7 +145,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim literal As System.Web.UI.DataBoundLiteralControl = DirectCast(sender, System.Web.UI.DataBoundLiteralControl)
         container = DirectCast(literal.BindingContainer, Telerik.Web.UI.GridItem)
         literal.SetDataBoundString(0, System.Convert.ToString(EncodeForScriptHref(Me.Eval("GenericField2")), System.Globalization.CultureInfo.CurrentCulture))
-        literal.SetDataBoundString(1, System.Convert.ToString(IIf(CObj(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(container.DataItem, "GenericField2").ToString())) Is System.DBNull.Value Or System.Web.UI.DataBinder.Eval(container.DataItem, "GenericField2").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField2"))), System.Globalization.CultureInfo.CurrentCulture))
+        literal.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(container.DataItem, "GenericField2").ToString()) Is System.DBNull.Value Or System.Web.UI.DataBinder.Eval(container.DataItem, "GenericField2").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField2"))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -216,7 +216,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl = CType(sender,Global.System.Web.UI.DataBoundLiteralControl)
         Dim Container As Global.Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer,Global.Telerik.Web.UI.GridItem)
         __ctrl.SetDataBoundString(0, Convert.ToString( EncodeForScriptHref(Eval("GenericField6"))  , System.Globalization.CultureInfo.CurrentCulture))
-        __ctrl.SetDataBoundString(1, Convert.ToString( IIf(CObj(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField6").ToString)) Is System.DBNull.Value Or DataBinder.Eval(Container.DataItem, "GenericField6").ToString = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("GenericField6")))  , System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(1, Convert.ToString( IIf(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField6").ToString) Is System.DBNull.Value Or DataBinder.Eval(Container.DataItem, "GenericField6").ToString = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("GenericField6")))  , System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _

@@ -259,7 +259,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBinding__control424(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim target As Global.System.Web.UI.WebControls.Image = CType(sender,Global.System.Web.UI.WebControls.Image)
         Dim Container As Global.Telerik.Web.UI.GridItem = CType(target.BindingContainer,Global.Telerik.Web.UI.GridItem)
-        target.ImageUrl = System.Convert.ToString( IIf(System.Web.UI.DataBinder.Eval(CType(Container,Global.Telerik.Web.UI.GridItem).DataItem,"PasswordResetEnabled").ToString() = "False", "/images/no.png", "/images/yes.png")  , System.Globalization.CultureInfo.CurrentCulture)
+        target.ImageUrl = System.Convert.ToString( IIf(System.Web.UI.DataBinder.Eval(Container.DataItem,"PasswordResetEnabled").ToString() = "False", "/images/no.png", "/images/yes.png")  , System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     '''<summary>

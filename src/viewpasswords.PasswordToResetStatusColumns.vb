@@ -364,9 +364,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Private Function __BuildControl__control379() As Telerik.Web.UI.GridTemplateColumn
     Dim __ctrl As New Telerik.Web.UI.GridTemplateColumn
     
-        Dim __parser As New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control380), Nothing)
-        
-        __ctrl.ItemTemplate = __parser
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control380), Nothing)
     
     __ctrl.HeaderText = "Password"
     
@@ -464,9 +462,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Private Function __BuildControl__control398() As Telerik.Web.UI.GridTemplateColumn
     Dim __ctrl As New Telerik.Web.UI.GridTemplateColumn
     
-        Dim __parser As New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control399), Nothing)
-        
-        __ctrl.ItemTemplate = __parser
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control399), Nothing)
     
     __ctrl.HeaderText = "Password Strength"
     
@@ -792,9 +788,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Private Function __BuildControl__control402() As Telerik.Web.UI.GridTemplateColumn
     Dim __ctrl As New Telerik.Web.UI.GridTemplateColumn
     
-        Dim __parser As New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control403), Nothing)
-        
-        __ctrl.ItemTemplate = __parser
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control403), Nothing)
     
     __ctrl.UniqueName = "ResetStatus"
     

@@ -51,7 +51,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRadGrid1() As Global.Telerik.Web.UI.RadGrid
-        Dim built As Global.Telerik.Web.UI.RadGrid
         Dim ctrl As Global.Telerik.Web.UI.RadGrid = New Global.Telerik.Web.UI.RadGrid()
         RadGrid1 = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -68,13 +67,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __BuildControl__control430(ctrl.GroupingSettings)
         __BuildControl__control431(ctrl.ClientSettings)
         __BuildControl__control434(ctrl.FilterMenu)
-        built = ctrl
-        Return built
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPasswordsPanel() As RadAjaxPanel
-        Dim built As RadAjaxPanel
         Dim ctrl As RadAjaxPanel = New RadAjaxPanel()
         PasswordsPanel = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -85,13 +82,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         child = __BuildControlRadGrid1()
         parser.AddParsedSubObject(child)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
-        built = ctrl
-        Return built
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlAddButton() As LinkButton
-        Dim built As LinkButton
         Dim ctrl As LinkButton = New LinkButton()
         AddButton = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -100,13 +95,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         ctrl.CausesValidation = False
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl("Add"))
-        built = ctrl
-        Return built
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlModifyActions() As HtmlGenericControl
-        Dim built As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         ModifyActions = ctrl
         ctrl.ID = "ModifyActions"
@@ -117,13 +110,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         child = __BuildControlAddButton()
         parser.AddParsedSubObject(child)
         parser.AddParsedSubObject(New LiteralControl("&nbsp;|&nbsp;" & vbCrLf & "                            "))
-        built = ctrl
-        Return built
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlDocumentsButton() As LinkButton
-        Dim built As LinkButton
         Dim ctrl As LinkButton = New LinkButton()
         DocumentsButton = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -132,13 +123,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         ctrl.CausesValidation = False
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl("Documents"))
-        built = ctrl
-        Return built
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPermalinkButton() As LinkButton
-        Dim built As LinkButton
         Dim ctrl As LinkButton = New LinkButton()
         PermalinkButton = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -148,103 +137,86 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         ctrl.OnClientClick = "openPasswordListPermalink(); return false;"
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl("Permalink"))
-        built = ctrl
-        Return built
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control437() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Grid Layout Actions..."
         item.Font.Italic = True
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control438() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Save Grid Layout"
         item.Value = "Save"
         item.ImageUrl = "/images/black-save-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control439() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Reset to 10 Records"
         item.Value = "10"
         item.ImageUrl = "/images/black-bars-10-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control440() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Reset to 20 Records"
         item.Value = "20"
         item.ImageUrl = "/images/black-bars-20-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control441() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Reset to 30 Records"
         item.Value = "30"
         item.ImageUrl = "/images/black-bars-30-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control442() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Reset to 40 Records"
         item.Value = "40"
         item.ImageUrl = "/images/black-bars-40-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control443() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Reset to 50 Records"
         item.Value = "50"
         item.ImageUrl = "/images/black-bars-50-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control444() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Reset to All Records"
         item.Value = "0"
         item.ImageUrl = "/images/black-bars-all-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
@@ -269,26 +241,21 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlGridActionsComboBox() As RadComboBox
-        Dim built As RadComboBox
         Dim ctrl As RadComboBox = New RadComboBox()
         GridActionsComboBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GridActionsComboBox"
         ctrl.Skin = "Metro"
-        Dim sized As RadComboBox = ctrl
-        Dim width As Unit = New Unit(160.0R, UnitType.Pixel)
-        sized.Width = width
+        ctrl.Width = New Unit(160.0R, UnitType.Pixel)
         ctrl.EnableScreenBoundaryDetection = True
         ctrl.OnClientSelectedIndexChanging = "GridActionsIndexChanging"
         ctrl.AutoPostBack = True
         __BuildControl__control436(ctrl.Items)
-        built = ctrl
-        Return built
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlGridActions() As HtmlGenericControl
-        Dim built As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         GridActions = ctrl
         ctrl.ID = "GridActions"
@@ -299,262 +266,219 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         child = __BuildControlGridActionsComboBox()
         parser.AddParsedSubObject(child)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-        built = ctrl
-        Return built
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control446() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "List Administrator Actions..."
         item.Font.Italic = True
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control447() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "PASSWORD LIST ACTIONS"
         item.IsSeparator = True
         item.CssClass = "BaseColor"
         CType(item, IAttributeAccessor).SetAttribute("style", "height: 16px !important; color: white;")
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control448() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Bulk Delete Selected Passwords"
         item.Value = "BulkDelete"
         item.Enabled = False
         item.ImageUrl = "/images/black-delete-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control449() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Bulk Permissions for Individual Passwords"
         item.Value = "BulkPermissions"
         item.ImageUrl = "~/images/black-bulk-permissions-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control450() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Bulk Update Passwords"
         item.Value = "BulkUpdate"
         item.ImageUrl = "/images/black-bulk-update-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control451() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Bulk Update Password Reset Options"
         item.Value = "BulkUpdateReset"
         item.ImageUrl = "/images/black-bulk-update-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control452() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Convert to Shared Password List"
         item.Value = "ConvertShared"
         item.ImageUrl = "/images/black-change-access-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control453() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Delete Password List"
         item.Value = "Delete"
         item.ImageUrl = "/images/black-delete-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control454() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Edit Password List Properties"
         item.Value = "Edit"
         item.ImageUrl = "/images/black-system-settings-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control455() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Import Passwords"
         item.Value = "Import"
         item.ImageUrl = "/images/black-import-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control456() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Save Password List as Template"
         item.Value = "Template"
         item.ImageUrl = "/images/black-password-list-templates-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control457() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Toggle Visibility of Delete Checkboxes"
         item.Value = "DeleteCheckboxes"
         item.ImageUrl = "/images/black-web-api-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control458() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Toggle Visibility of Web API IDs"
         item.Value = "WebAPI"
         item.ImageUrl = "/images/black-web-api-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control459() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "View Password List Permissions"
         item.Value = "Permissions"
         item.ImageUrl = "/images/black-user-accounts-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control460() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "View Recycle Bin"
         item.Value = "RecycleBin"
         item.ImageUrl = "/images/black-recycle-bin-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control461() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "EXPORT"
         item.IsSeparator = True
         item.CssClass = "BaseColor"
         CType(item, IAttributeAccessor).SetAttribute("style", "height: 16px !important; color: white;")
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control462() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "All Password History Report"
         item.Value = "ExportHistory"
         item.ImageUrl = "/images/black-report-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control463() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "All Passwords Report"
         item.Value = "Export"
         item.ImageUrl = "/images/black-report-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control464() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Enumerated Permissions Report"
         item.Value = "EnumeratedPermissions"
         item.ImageUrl = "/images/black-report-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control465() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Password Strength Report"
         item.Value = "ExportPasswordStrength"
         item.ImageUrl = "/images/black-report-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control466() As RadComboBoxItem
-        Dim built As RadComboBoxItem
         Dim item As RadComboBoxItem = New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Standard Permissions Report"
         item.Value = "ExportPermissions"
         item.ImageUrl = "/images/black-report-16.png"
-        built = item
-        Return built
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
@@ -607,26 +531,21 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlListAdminActionsComboBox() As RadComboBox
-        Dim built As RadComboBox
         Dim ctrl As RadComboBox = New RadComboBox()
         ListAdminActionsComboBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ListAdminActionsComboBox"
         ctrl.Skin = "Metro"
-        Dim sized As RadComboBox = ctrl
-        Dim width As Unit = New Unit(290.0R, UnitType.Pixel)
-        sized.Width = width
+        ctrl.Width = New Unit(290.0R, UnitType.Pixel)
         ctrl.AutoPostBack = True
         ctrl.EnableScreenBoundaryDetection = True
         ctrl.OnClientSelectedIndexChanging = "ListAdminActionsComboBoxIndexChanging"
         __BuildControl__control445(ctrl.Items)
-        built = ctrl
-        Return built
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlListAdminActions() As HtmlGenericControl
-        Dim built As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         ListAdminActions = ctrl
         ctrl.ID = "ListAdminActions"
@@ -637,8 +556,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         child = __BuildControlListAdminActionsComboBox()
         parser.AddParsedSubObject(child)
         parser.AddParsedSubObject(New LiteralControl("                                " & vbCrLf & "                            "))
-        built = ctrl
-        Return built
+        Return ctrl
     End Function
 End Class
 End Namespace
