@@ -145,13 +145,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
 
-        Dim LinkButton7 As Global.System.Web.UI.WebControls.LinkButton
-        Dim DataBoundLiteralControl2 As Global.System.Web.UI.DataBoundLiteralControl
+        Dim maskedButton As Global.System.Web.UI.WebControls.LinkButton
+        Dim copyLiteral As Global.System.Web.UI.DataBoundLiteralControl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
-        LinkButton7 = Me.__BuildControl__control202
-        __parser.AddParsedSubObject(LinkButton7)
-        DataBoundLiteralControl2 = Me.__BuildControl__control204
-        __parser.AddParsedSubObject(DataBoundLiteralControl2)
+        maskedButton = Me.__BuildControl__control202
+        __parser.AddParsedSubObject(maskedButton)
+        copyLiteral = Me.__BuildControl__control204
+        __parser.AddParsedSubObject(copyLiteral)
 
     End Sub
 
@@ -292,17 +292,17 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
 
-        Dim DataBoundLiteralControl4 As Global.System.Web.UI.DataBoundLiteralControl
-        Dim Image2 As Global.System.Web.UI.WebControls.Image
-        Dim Image3 As Global.System.Web.UI.WebControls.Image
-        DataBoundLiteralControl4 = Me.__BuildControl__control207
-        __parser.AddParsedSubObject(DataBoundLiteralControl4)
-        Image2 = Me.__BuildControl__control208
-        __parser.AddParsedSubObject(Image2)
+        Dim linkLiteral As Global.System.Web.UI.DataBoundLiteralControl
+        Dim launchImage As Global.System.Web.UI.WebControls.Image
+        Dim fillerImage As Global.System.Web.UI.WebControls.Image
+        linkLiteral = Me.__BuildControl__control207
+        __parser.AddParsedSubObject(linkLiteral)
+        launchImage = Me.__BuildControl__control208
+        __parser.AddParsedSubObject(launchImage)
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                         </a>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
                     "                                        "))
-        Image3 = Me.__BuildControl__control209
-        __parser.AddParsedSubObject(Image3)
+        fillerImage = Me.__BuildControl__control209
+        __parser.AddParsedSubObject(fillerImage)
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
 
     End Sub
@@ -376,9 +376,9 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
 
-        Dim DataBoundLiteralControl5 As Global.System.Web.UI.DataBoundLiteralControl
-        DataBoundLiteralControl5 = Me.__BuildControl__control212
-        __parser.AddParsedSubObject(DataBoundLiteralControl5)
+        Dim linkLiteral As Global.System.Web.UI.DataBoundLiteralControl
+        linkLiteral = Me.__BuildControl__control212
+        __parser.AddParsedSubObject(linkLiteral)
 
     End Sub
 
@@ -472,9 +472,9 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
 
-        Dim DataBoundLiteralControl6 As Global.System.Web.UI.DataBoundLiteralControl
-        DataBoundLiteralControl6 = Me.__BuildControl__control216
-        __parser.AddParsedSubObject(DataBoundLiteralControl6)
+        Dim literal As Global.System.Web.UI.DataBoundLiteralControl
+        literal = Me.__BuildControl__control216
+        __parser.AddParsedSubObject(literal)
 
     End Sub
 

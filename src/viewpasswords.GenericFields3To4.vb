@@ -207,9 +207,9 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         ctrl.ToolTip = "Click to Show or Hide Password"
         ctrl.OnClientClick = "initiateShowHidePassword(this.id, this.innerHTML); return false;"
         ctrl.Attributes("Style") = "margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"
-        Dim __parser1 As System.Web.UI.DataBoundLiteralControl
-        __parser1 = Me.__BuildControl__control254
-        CType(ctrl,System.Web.UI.IParserAccessor).AddParsedSubObject(__parser1)
+        Dim maskedLiteral As System.Web.UI.DataBoundLiteralControl
+        maskedLiteral = Me.__BuildControl__control254
+        CType(ctrl,System.Web.UI.IParserAccessor).AddParsedSubObject(maskedLiteral)
         
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control253
         Return ctrl

@@ -89,11 +89,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Private Sub __BuildControl__control286(ByVal __ctrl As System.Web.UI.Control)
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(""& Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
-        Dim MaskedGenericField6Button1 As Global.System.Web.UI.WebControls.LinkButton
-        MaskedGenericField6Button1 = Me.__BuildControl__control287
-        __parser.AddParsedSubObject(MaskedGenericField6Button1)
-        Dim MaskedGenericField6Button2 As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control289
-        __parser.AddParsedSubObject(MaskedGenericField6Button2)
+        Dim maskedButton As Global.System.Web.UI.WebControls.LinkButton
+        maskedButton = Me.__BuildControl__control287
+        __parser.AddParsedSubObject(maskedButton)
+        Dim copyLiteral As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control289
+        __parser.AddParsedSubObject(copyLiteral)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -172,15 +172,15 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control291(ByVal __ctrl As System.Web.UI.Control)
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
-        Dim LaunchURLHyperLink11 As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control292
-        __parser.AddParsedSubObject(LaunchURLHyperLink11)
-        Dim LaunchURLImageGen61 As Global.System.Web.UI.WebControls.Image
-        LaunchURLImageGen61 = Me.__BuildControl__control293
-        __parser.AddParsedSubObject(LaunchURLImageGen61)
+        Dim linkLiteral As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control292
+        __parser.AddParsedSubObject(linkLiteral)
+        Dim launchImage As Global.System.Web.UI.WebControls.Image
+        launchImage = Me.__BuildControl__control293
+        __parser.AddParsedSubObject(launchImage)
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(""& Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                         </a>"& Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
-        Dim URLFillerGen61 As Global.System.Web.UI.WebControls.Image
-        URLFillerGen61 = Me.__BuildControl__control294
-        __parser.AddParsedSubObject(URLFillerGen61)
+        Dim fillerImage As Global.System.Web.UI.WebControls.Image
+        fillerImage = Me.__BuildControl__control294
+        __parser.AddParsedSubObject(fillerImage)
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(""& Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
     End Sub
 
@@ -222,8 +222,8 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control296(ByVal __ctrl As System.Web.UI.Control)
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
-        Dim LaunchURLHyperLink21 As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control297
-        __parser.AddParsedSubObject(LaunchURLHyperLink21)
+        Dim linkLiteral As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control297
+        __parser.AddParsedSubObject(linkLiteral)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -278,8 +278,8 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control300(ByVal __ctrl As System.Web.UI.Control)
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
-        Dim TemplateOutputField71 As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control301
-        __parser.AddParsedSubObject(TemplateOutputField71)
+        Dim literal As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control301
+        __parser.AddParsedSubObject(literal)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _

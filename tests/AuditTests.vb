@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>Issue 5: the recent activity panel (RadGrid2) and AddAuditLink's audit events.</summary>
+''' <summary>The recent activity panel (RadGrid2) and AddAuditLink's audit events.</summary>
 <Collection("hosts")>
 Public Class AuditTests
     Inherits HostTests

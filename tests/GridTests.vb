@@ -4,7 +4,7 @@ Imports System.Text
 Imports System.Text.RegularExpressions
 Imports Xunit
 
-''' <summary>Issue 3: the list's passwords in RadGrid1.</summary>
+''' <summary>The list's passwords in RadGrid1.</summary>
 <Collection("hosts")>
 Public Class GridTests
     Inherits HostTests

@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>Issue 6: the row actions menu (RadMenu1) and the GetValue button.</summary>
+''' <summary>The row actions menu (RadMenu1) and the GetValue button.</summary>
 <Collection("hosts")>
 Public Class MenuTests
     Inherits HostTests

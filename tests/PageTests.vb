@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>Issue 2: the page renders, and the head script's branches.</summary>
+''' <summary>The page renders, and the head script's branches.</summary>
 <Collection("hosts")>
 Public Class PageTests
     Inherits HostTests

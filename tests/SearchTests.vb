@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>Issue 4: the search box filters RadGrid1.</summary>
+''' <summary>The search box filters RadGrid1.</summary>
 <Collection("hosts")>
 Public Class SearchTests
     Inherits HostTests

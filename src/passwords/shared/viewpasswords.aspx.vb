@@ -296,7 +296,7 @@ Partial Public Class passwords_Shared_viewpasswords
     Private Shared Function StrengthLevel(strength As String) As Integer
         Dim score As Integer
         If Not Integer.TryParse(strength, score) Then Return -1
-        Return Math.Max(0, Math.Min(4, score \ 20))
+        Return Math.Max(0, Math.Min(StrengthLevels.Length - 1, score \ 20))
     End Function
 
     ''' <summary>
