@@ -22,31 +22,17 @@ End Namespace
 Namespace Telerik.Web.UI
     Public Enum AnimationType
         None
-        Linear
-        InQuad
-        OutQuad
-        InOutQuad
-        InQuint
         OutQuint
-        InOutQuint
     End Enum
 
     Public Enum ToolTipPosition
-        TopLeft
-        TopCenter
-        TopRight
-        MiddleLeft
-        Center
-        MiddleRight
         BottomLeft
         BottomCenter
-        BottomRight
     End Enum
 
     Public Enum ToolTipRelativeDisplay
         Mouse
         Element
-        BrowserWindow
     End Enum
 
     ''' <summary>Animation settings: accepted and ignored.</summary>
@@ -122,12 +108,10 @@ Namespace Telerik.Web.UI
 
     Public Class AjaxClientEvents
         Public Property OnRequestStart As String = ""
-        Public Property OnResponseEnd As String = ""
     End Class
 
     Public Class AjaxUpdatedControl
         Public Property ControlID As String = ""
-        Public Property LoadingPanelID As String = ""
         Public Property UpdatePanelRenderMode As UpdatePanelRenderMode = UpdatePanelRenderMode.Block
     End Class
 

@@ -14,28 +14,11 @@ Namespace Telerik.Web.UI
     Public Enum GridKnownFunction
         NoFilter
         Contains
-        DoesNotContain
-        StartsWith
-        EndsWith
-        EqualTo
-        NotEqualTo
-        GreaterThan
-        LessThan
-        GreaterThanOrEqualTo
-        LessThanOrEqualTo
-        IsEmpty
-        NotIsEmpty
-        IsNull
-        NotIsNull
     End Enum
 
     Public Enum GridPagerMode
         NextPrev
-        NumericPages
         NextPrevAndNumeric
-        Advanced
-        NextPrevNumericAndAdvanced
-        Slider
     End Enum
 
     ' Settings below are accepted and ignored: the grid shows every row, unsorted and unfiltered,
@@ -175,23 +158,11 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Class GridTableView
-        Friend Sub New(ByVal owner As RadGrid)
-            OwnerGrid = owner
-        End Sub
-
-        Public ReadOnly Property OwnerGrid As RadGrid
         Public Property DataKeyNames As String() = New String() {}
         Public Property ClientDataKeyNames As String() = New String() {}
         Public Property AllowFilteringByColumn As Boolean
         Public ReadOnly Property Columns As New GridColumnCollection()
         Public ReadOnly Property PagerStyle As New GridPagerStyle()
-
-        Public ReadOnly Property Items As IList(Of GridItem)
-            Get
-                Return OwnerGrid.Items
-            End Get
-        End Property
-
     End Class
 
     ''' <summary>A cell of a row: a td holding its column's controls, or its Text.</summary>
@@ -220,13 +191,11 @@ Namespace Telerik.Web.UI
         Friend ReadOnly CellList As New List(Of GridTableCell)()
         Private _dataItem As Object
 
-        Friend Sub New(ByVal owner As GridTableView, ByVal index As Integer, ByVal dataItem As Object)
-            OwnerTableView = owner
+        Friend Sub New(ByVal index As Integer, ByVal dataItem As Object)
             ItemIndex = index
             _dataItem = dataItem
         End Sub
 
-        Public ReadOnly Property OwnerTableView As GridTableView
         Public ReadOnly Property ItemIndex As Integer
 
         ''' <summary>The row's data: set only in the request that bound the grid.</summary>
@@ -281,7 +250,7 @@ Namespace Telerik.Web.UI
 
         Public Sub New()
             MyBase.New(HtmlTextWriterTag.Table)
-            MasterTableView = New GridTableView(Me)
+            MasterTableView = New GridTableView()
         End Sub
 
         Public ReadOnly Property MasterTableView As GridTableView
@@ -348,7 +317,7 @@ Namespace Telerik.Web.UI
         ' The row goes into the tree before its cells are filled and bound: Control.DataBind pushes
         ' the row's data item (for Page.Eval) only for a naming container that is in the page.
         Private Sub AddRow(ByVal index As Integer, ByVal dataItem As Object)
-            Dim item As New GridItem(MasterTableView, index, dataItem)
+            Dim item As New GridItem(index, dataItem)
             item.ID = "i" & index.ToString(CultureInfo.InvariantCulture)
             Controls.Add(item)
             _items.Add(item)

@@ -9,9 +9,6 @@ Namespace Telerik.Web.UI
     ''' <summary>Names of client handlers: accepted and not rendered.</summary>
     Public Class InputClientEvents
         Public Property OnValueChanged As String = ""
-        Public Property OnKeyPress As String = ""
-        Public Property OnFocus As String = ""
-        Public Property OnBlur As String = ""
     End Class
 
     ''' <summary>A text input that keeps its posted text across postbacks, as a TextBox does.</summary>
