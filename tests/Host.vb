@@ -50,9 +50,7 @@ Public NotInheritable Class PageHost
 
     ''' <summary>The shipped data file: its schema and password list 1, no passwords.</summary>
     Public Shared Function ShippedData() As DataSet
-        Dim data As New DataSet()
-        data.ReadXml(Path.Combine(Top, "src", "App_Data", "Passwords.xml"), XmlReadMode.ReadSchema)
-        Return data
+        Return LoadData(Path.Combine(Top, "src", "App_Data", "Passwords.xml"))
     End Function
 
     Public Sub WriteData(data As DataSet)
@@ -60,8 +58,12 @@ Public NotInheritable Class PageHost
     End Sub
 
     Public Function ReadData() As DataSet
+        Return LoadData(DataFile)
+    End Function
+
+    Private Shared Function LoadData(file As String) As DataSet
         Dim data As New DataSet()
-        data.ReadXml(DataFile, XmlReadMode.ReadSchema)
+        data.ReadXml(file, XmlReadMode.ReadSchema)
         Return data
     End Function
 
